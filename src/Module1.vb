@@ -1,0 +1,12 @@
+Module Module1
+
+    ''' <summary>
+    ''' Cleans the Temporary Internet Files: every file under the InternetCache folder, those in
+    ''' its subfolders included. Errors go to the caller.
+    ''' </summary>
+    Sub Main()
+        For Each fileName As String In My.Computer.FileSystem.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache), FileIO.SearchOption.SearchAllSubDirectories)
+            My.Computer.FileSystem.DeleteFile(fileName)
+        Next
+    End Sub
+End Module
