@@ -12,7 +12,7 @@ Public Class Form2Tests
         app.GetType().GetMethod("OnCreateSplashScreen", flags).Invoke(app, Nothing)
         app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
         app.SplashScreen.Show()
-        app.GetType().GetProperty("MainForm", flags).GetValue(app).Show()
+        MainForm(app).Show()
         Return app
     End Function
 
