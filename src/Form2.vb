@@ -11,8 +11,9 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Any error ends the routine silently at ExitPoint, so one locked file leaves it and every
-    ''' later file in place. The cookie, history and recent-list routines below work the same way.
+    ''' An error before the loop ends the routine silently at ExitPoint. From the loop on, each file,
+    ''' in subfolders too, is tried even if an earlier one is locked. The cookie, history and
+    ''' recent-list routines below work the same way.
     ''' </summary>
     Public Sub DelIECache()
         'Clean Internet Cache
@@ -29,11 +30,11 @@ Public Class Form2
         File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache).ToString(), FileAttributes.Normal)
         'This will get all the files in the directory
         Dim files As String()
-        files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache))
+        files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache), "*", SearchOption.AllDirectories)
+        On Error Resume Next
         'This will recurse threw the loop to delete all of the files
         For Each fileName As String In files
-            ' Resetting the attributes first stops a read-only top-level file from making Delete
-            ' fail. Files in subfolders are not reset.
+            ' Resetting the attributes first stops a read-only file from making Delete fail.
             File.SetAttributes(fileName, FileAttributes.Normal)
             File.Delete(fileName)
         Next
@@ -55,7 +56,8 @@ ExitPoint:
         File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.Cookies).ToString(), FileAttributes.Normal)
         'This will get all the files in the directory
         Dim files As String()
-        files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Cookies))
+        files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Cookies), "*", SearchOption.AllDirectories)
+        On Error Resume Next
         'This will recurse threw the loop to delete all of the files
         For Each fileName As String In files
             File.SetAttributes(fileName, FileAttributes.Normal)
@@ -77,7 +79,8 @@ ExitPoint:
         File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.History).ToString(), FileAttributes.Normal)
         'This will get all the files in the directory
         Dim files As String()
-        files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.History))
+        files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.History), "*", SearchOption.AllDirectories)
+        On Error Resume Next
         'This will recurse threw the loop to delete all of the files
         For Each fileName As String In files
             File.SetAttributes(fileName, FileAttributes.Normal)
@@ -100,7 +103,8 @@ ExitPoint:
         File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.Recent).ToString(), FileAttributes.Normal)
         'This will get all the files in the directory
         Dim files As String()
-        files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Recent))
+        files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Recent), "*", SearchOption.AllDirectories)
+        On Error Resume Next
         'This will recurse threw the loop to delete all of the files
         For Each fileName As String In files
             File.SetAttributes(fileName, FileAttributes.Normal)
