@@ -145,12 +145,12 @@ ExitPoint:
 
     Private Sub btnIndex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndex.Click
         ' Find the "Internet History" folder.
-        Dim anOString As Object
-        anOString = Environment.GetFolderPath(Environment.SpecialFolder.History)
+        Dim historyFolder As String
+        historyFolder = Environment.GetFolderPath(Environment.SpecialFolder.History)
         ' From here on each delete is tried even if an earlier one fails because its file is
         ' missing or in use.
         On Error Resume Next
-        My.Computer.FileSystem.DeleteFile(anOString & "\History.IE5\index.dat")
+        My.Computer.FileSystem.DeleteFile(historyFolder & "\History.IE5\index.dat")
         My.Computer.FileSystem.DeleteFile("C:\Documents and Settings\Administrator\Local Settings\History\History.IE5\index.dat")
     End Sub
 
