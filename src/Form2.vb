@@ -27,7 +27,7 @@ Public Class Form2
 
 
         'Clear All the other files...
-        File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache).ToString(), FileAttributes.Normal)
+        File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache), FileAttributes.Normal)
         'This will get all the files in the directory
         Dim files As String()
         files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache), "*", SearchOption.AllDirectories)
@@ -53,7 +53,7 @@ ExitPoint:
 
 
         'Clear All the other files...
-        File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.Cookies).ToString(), FileAttributes.Normal)
+        File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.Cookies), FileAttributes.Normal)
         'This will get all the files in the directory
         Dim files As String()
         files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Cookies), "*", SearchOption.AllDirectories)
@@ -76,7 +76,7 @@ ExitPoint:
 
 
         'Clear All the other files...
-        File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.History).ToString(), FileAttributes.Normal)
+        File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.History), FileAttributes.Normal)
         'This will get all the files in the directory
         Dim files As String()
         files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.History), "*", SearchOption.AllDirectories)
@@ -100,7 +100,7 @@ ExitPoint:
 
 
         'Clear All the other files...
-        File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.Recent).ToString(), FileAttributes.Normal)
+        File.SetAttributes(Environment.GetFolderPath(Environment.SpecialFolder.Recent), FileAttributes.Normal)
         'This will get all the files in the directory
         Dim files As String()
         files = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Recent), "*", SearchOption.AllDirectories)
