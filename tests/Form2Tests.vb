@@ -1,5 +1,5 @@
 ''' <summary>
-''' Each job through a shown Form2, started as My.MyApplication starts it where the start matters.
+''' Form2's Clean buttons, menu items and ways of closing, through the program's own start where the start matters.
 ''' </summary>
 Public Class Form2Tests
 
